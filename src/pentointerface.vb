@@ -152,9 +152,13 @@ Public Class pentointerface
     ''' </summary>
     Public Sub acceptMouseEventInLIb(x As Integer, y As Integer)
         Dim p As Integer = x \ SlotWidth
-        If p < PieceLetters.Length AndAlso Not onBoard(p) AndAlso Not notused.Contains(PieceLetters(p)) Then selected = p
+        If p < PieceLetters.Length AndAlso pickable(p) Then selected = p
         drawAll()
     End Sub
+
+    Private Function pickable(p As Integer) As Boolean
+        Return Not onBoard(p) AndAlso Not notused.Contains(PieceLetters(p))
+    End Function
 
     Private Sub moveSelected(dx As Integer, dy As Integer)
         If selected < 0 OrElse Not onBoard(selected) Then Return
@@ -238,8 +242,7 @@ Public Class pentointerface
         Using strip As New Bitmap(PieceLetters.Length * SlotWidth, 50), g As Graphics = Graphics.FromImage(strip)
             g.Clear(Color.White)
             For p As Integer = 0 To 11
-                Dim grey As Boolean = onBoard(p) OrElse notused.Contains(PieceLetters(p))
-                Using brush As New SolidBrush(If(grey, Color.Silver, PieceColors(p)))
+                Using brush As New SolidBrush(If(pickable(p), PieceColors(p), Color.Silver))
                     For Each c As Point In shape(p)
                         g.FillRectangle(brush, p * SlotWidth + 3 + c.X * StripCell, 13 + c.Y * StripCell, StripCell - 1, StripCell - 1)
                     Next
