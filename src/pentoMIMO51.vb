@@ -14,7 +14,7 @@ Public Class pentoMIMO51
     Private Sub pentoMIMO51_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim graphic1, graphic2 As Graphics
         ' Drawing through a Graphics from CreateGraphics is not kept; the next repaint of the
-        ' control paints over it.
+        ' control paints over it with its image, which the end of Load sets to the engine's picture.
         graphic1 = Canvas.CreateGraphics
         graphic2 = inLibrary.CreateGraphics
         Me.Text = My.Resources.pentoMIMO_title_for_all
@@ -25,6 +25,8 @@ Public Class pentoMIMO51
         Me.Refresh()
         Pentomimo.setValues(Canvas.CreateGraphics, Canvas.Width, Canvas.Height, False)
         Pentomimo.acceptCommandEvents("NEW")
+        Canvas.Image = Pentomimo.canvasPicture
+        inLibrary.Image = Pentomimo.stripPicture
     End Sub
 
     ''' <summary>

@@ -22,6 +22,8 @@ Public Class pentoMIMO52
         ' follow the constructor.
         Me.pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
         Call pentomimo.acceptCommandEvents("NEW")
+        Me.Canvas.Image = pentomimo.canvasPicture
+        Me.inLibrary.Image = pentomimo.stripPicture
     End Sub
 
     Private Sub Form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -22,6 +22,8 @@ Public Class pentoMIMO53
         ' case-blind Visual Basic.
         Me.pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
         Call pentomimo.acceptCommandEvents("NEW")
+        Me.Canvas.Image = pentomimo.canvasPicture
+        Me.inLibrary.Image = pentomimo.stripPicture
     End Sub
 
     ''' <summary>

@@ -23,6 +23,8 @@ Public Class pentoMIMO54
         Me.pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
         ' NEW is sent last, once the engine has its drawing values.
         Call pentomimo.acceptCommandEvents("NEW")
+        Me.Canvas.Image = pentomimo.canvasPicture
+        Me.inLibrary.Image = pentomimo.stripPicture
     End Sub
 
     Private Sub Form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

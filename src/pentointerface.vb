@@ -29,6 +29,12 @@ Public Class pentointerface
     Private icon, backimage As Image
 
     ''' <summary>
+    ''' The canvas and the strip as last drawn; a window shows them as its controls' images, so that a
+    ''' repaint keeps them.
+    ''' </summary>
+    Public canvasPicture, stripPicture As Bitmap
+
+    ''' <summary>
     ''' For each piece: its cells in its present orientation, whether it is on the board, and there the
     ''' cell of the top-left corner of its bounding box.
     ''' </summary>
@@ -69,6 +75,7 @@ Public Class pentointerface
                 shape(p)(k) = New Point(Val(FirstCells(p)(2 * k)), Val(FirstCells(p)(2 * k + 1)))
             Next
         Next
+        stripPicture = New Bitmap(PieceLetters.Length * SlotWidth, 50)
         setValues(canvasGraphics, canvasWidth, canvasHeight, False)
     End Sub
 
@@ -80,6 +87,7 @@ Public Class pentointerface
         canvasWidth = width
         canvasHeight = height
         cellSize = Math.Min(width \ cols, height \ rows)
+        canvasPicture = New Bitmap(width, height)
         If redraw Then drawAll()
     End Sub
 
@@ -206,11 +214,11 @@ Public Class pentointerface
     End Function
 
     ''' <summary>
-    ''' Draws the canvas and the strip each into an off-screen bitmap, then copies it whole, so that
-    ''' nothing flickers. When every board cell is covered, the icon and the title stand over the board.
+    ''' Draws the canvas and the strip each into its picture, then copies it whole, so that nothing
+    ''' flickers. When every board cell is covered, the icon and the title stand over the board.
     ''' </summary>
     Private Sub drawAll()
-        Using picture As New Bitmap(canvasWidth, canvasHeight), g As Graphics = Graphics.FromImage(picture)
+        Using g As Graphics = Graphics.FromImage(canvasPicture)
             g.DrawImage(backimage, 0, 0, canvasWidth, canvasHeight)
             Dim solved As Boolean = True
             For j As Integer = 0 To rows - 1
@@ -237,9 +245,9 @@ Public Class pentointerface
                     g.DrawString(title, font, Brushes.Black, middleX - textSize.Width / 2, middleY)
                 End Using
             End If
-            canvasGraphics.DrawImage(picture, 0, 0, canvasWidth, canvasHeight)
+            canvasGraphics.DrawImage(canvasPicture, 0, 0, canvasWidth, canvasHeight)
         End Using
-        Using strip As New Bitmap(PieceLetters.Length * SlotWidth, 50), g As Graphics = Graphics.FromImage(strip)
+        Using g As Graphics = Graphics.FromImage(stripPicture)
             g.Clear(Color.White)
             For p As Integer = 0 To 11
                 Using brush As New SolidBrush(If(pickable(p), PieceColors(p), Color.Silver))
@@ -249,7 +257,7 @@ Public Class pentointerface
                 End Using
                 If p = selected Then g.DrawRectangle(Pens.Black, p * SlotWidth, 0, SlotWidth - 1, 49)
             Next
-            libraryGraphics.DrawImage(strip, 0, 0, strip.Width, strip.Height)
+            libraryGraphics.DrawImage(stripPicture, 0, 0, stripPicture.Width, stripPicture.Height)
         End Using
     End Sub
 End Class

@@ -11,4 +11,30 @@ Public Class BoardWindowTests
             window.Close()
         Next
     End Sub
+
+    ''' <summary>
+    ''' A window covered and uncovered repaints its canvas and strip: they show the board's empty
+    ''' cells (beige) and the F piece (red), not the blank images they were designed with.
+    ''' </summary>
+    <Fact>
+    Public Sub EachBoardWindowShowsItsBoardAndStripAgainWhenRepainted()
+        For Each window As Form In {New pentoMIMO11, New pentoMIMO12, New pentoMIMO51, New pentoMIMO52, New pentoMIMO53, New pentoMIMO54}
+            window.Show()
+            Assert.True(Shows(window.Controls("Canvas"), Color.Beige))
+            Assert.True(Shows(window.Controls("inLibrary"), Color.Red))
+            window.Close()
+        Next
+    End Sub
+
+    Private Shared Function Shows(control As Control, colour As Color) As Boolean
+        Using repainted As New Bitmap(control.Width, control.Height)
+            control.DrawToBitmap(repainted, New Rectangle(Point.Empty, repainted.Size))
+            For y As Integer = 0 To repainted.Height - 1
+                For x As Integer = 0 To repainted.Width - 1
+                    If repainted.GetPixel(x, y).ToArgb() = colour.ToArgb() Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
 End Class
