@@ -33,7 +33,7 @@ Public Class pentoMIMO12
     ''' <summary>
     ''' Keys other than these six are ignored.
     ''' </summary>
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub pentoMIMO12_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Up Then
             Pentomimo.acceptCommandEvents("UP")
         ElseIf e.KeyCode = Keys.Down Then

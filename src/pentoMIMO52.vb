@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class pentoMIMO52
     Public Pentomimo As pentointerface
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub pentoMIMO52_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim g2 As Graphics
         Dim g3 As Graphics
         g2 = Canvas.CreateGraphics
@@ -26,7 +26,7 @@ Public Class pentoMIMO52
         Me.inLibrary.Image = pentomimo.stripPicture
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub pentoMIMO52_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Up Then
             Pentomimo.acceptCommandEvents("UP")
         ElseIf e.KeyCode = Keys.Down Then

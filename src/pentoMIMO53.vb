@@ -29,7 +29,7 @@ Public Class pentoMIMO53
     ''' <summary>
     ''' Keys other than these six are ignored.
     ''' </summary>
-    Private Sub Form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub pentoMIMO53_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Up Then
             Pentomimo.acceptCommandEvents("UP")
         ElseIf e.KeyCode = Keys.Down Then

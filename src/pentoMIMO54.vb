@@ -27,7 +27,7 @@ Public Class pentoMIMO54
         Me.inLibrary.Image = pentomimo.stripPicture
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub pentoMIMO54_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Up Then
             Pentomimo.acceptCommandEvents("UP")
         ElseIf e.KeyCode = Keys.Down Then
