@@ -13,14 +13,11 @@ Public Class pentoMIMO12
     ''' The engine has to exist before setValues and NEW use it, so these steps keep this order.
     ''' </summary>
     Private Sub pentoMIMO12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim graphic1, graphic2 As Graphics
-        ' Drawing through a Graphics from CreateGraphics is not kept; the next repaint of the
-        ' control paints over it with its image, which the end of Load sets to the engine's picture.
-        graphic1 = Canvas.CreateGraphics
-        graphic2 = inLibrary.CreateGraphics
         Me.Text = My.Resources.pentoMIMO_title_for_all
         pentoMIMO_symbol.Image = My.Resources.pentoMIMO12A_symbol
-        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, graphic1, graphic2, My.Resources.pentoMIMO12_title,
+        ' Drawing through a Graphics from CreateGraphics is not kept; the next repaint of the
+        ' control paints over it with its image, which the end of Load sets to the engine's picture.
+        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, inLibrary.CreateGraphics, My.Resources.pentoMIMO12_title,
            My.Resources.pentoMIMO12_col, My.Resources.pentoMIMO12_row, My.Resources.pentoMIMO12_map,
            My.Resources.pentoMIMO_12A, My.Resources.PentoMIMO12_backimage, My.Resources.pentoMIMO12_notused)
         Me.Refresh()

@@ -12,14 +12,11 @@ Public Class pentoMIMO51
     ''' The engine has to exist before setValues and NEW use it, so these steps keep this order.
     ''' </summary>
     Private Sub pentoMIMO51_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim graphic1, graphic2 As Graphics
-        ' Drawing through a Graphics from CreateGraphics is not kept; the next repaint of the
-        ' control paints over it with its image, which the end of Load sets to the engine's picture.
-        graphic1 = Canvas.CreateGraphics
-        graphic2 = inLibrary.CreateGraphics
         Me.Text = My.Resources.pentoMIMO_title_for_all
         pentoMIMO_symbol.Image = My.Resources.pentoMIMO51A_symbol
-        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, graphic1, graphic2, My.Resources.pentoMIMO51_title,
+        ' Drawing through a Graphics from CreateGraphics is not kept; the next repaint of the
+        ' control paints over it with its image, which the end of Load sets to the engine's picture.
+        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, inLibrary.CreateGraphics, My.Resources.pentoMIMO51_title,
            My.Resources.pentoMIMO51_col, My.Resources.pentoMIMO51_row, My.Resources.pentoMIMO51_map,
            My.Resources.pentoMIMO11_icon, My.Resources.pentoMIMO51_backimage, My.Resources.pentoMIMO51_notused)
         Me.Refresh()

@@ -4,19 +4,13 @@
 Public Class pentoMIMO52
     Public Pentomimo As pentointerface
     Private Sub pentoMIMO52_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim g2 As Graphics
-        Dim g3 As Graphics
-        g2 = Canvas.CreateGraphics
-        g3 = Me.inLibrary.CreateGraphics
-
-
         Me.Text = My.Resources.pentoMIMO_title_for_all
 
         Me.pentoMIMO_symbol.Image = My.Resources.pentoMIMO52A_symbol
 
         ' The canvas size is passed to the engine; the mouse positions sent below are in the same
         ' canvas pixels.
-        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, g2, g3, My.Resources.pentoMIMO52_title, My.Resources.pentoMIMO52_col, My.Resources.pentoMIMO52_row, My.Resources.pentoMIMO52_map, My.Resources.pentoMIMO11_icon, My.Resources.pentoMIMO52_backimage, My.Resources.pentoMIMO52_notused)
+        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO52_title, My.Resources.pentoMIMO52_col, My.Resources.pentoMIMO52_row, My.Resources.pentoMIMO52_map, My.Resources.pentoMIMO11_icon, My.Resources.pentoMIMO52_backimage, My.Resources.pentoMIMO52_notused)
         Me.Refresh()
         ' pentomimo and Pentomimo are one field, as Visual Basic ignores case; this line must
         ' follow the constructor.

@@ -4,19 +4,13 @@ Public Class pentoMIMO53
     ''' Pentomimo is assigned only here; the key and mouse handlers below rely on Load having run.
     ''' </summary>
     Private Sub pentoMIMO53_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim g2 As Graphics
-        Dim g3 As Graphics
-        g2 = Canvas.CreateGraphics
-        g3 = Me.inLibrary.CreateGraphics
-
-
         Me.Text = My.Resources.pentoMIMO_title_for_all
 
         Me.pentoMIMO_symbol.Image = My.Resources.pentoMIMO53_symbol
 
         ' The 500 by 400 canvas size goes to the engine; mouse positions sent below are in those
         ' canvas pixels.
-        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, g2, g3, My.Resources.pentoMIMO53_title, My.Resources.pentoMIMO53_col, My.Resources.pentoMIMO53_row, My.Resources.pentoMIMO53_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO53_backimage, My.Resources.pentoMIMO53_notused)
+        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO53_title, My.Resources.pentoMIMO53_col, My.Resources.pentoMIMO53_row, My.Resources.pentoMIMO53_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO53_backimage, My.Resources.pentoMIMO53_notused)
         Me.Refresh()
         ' This runs after the constructor, since pentomimo names the same field as Pentomimo in
         ' case-blind Visual Basic.

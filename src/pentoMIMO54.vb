@@ -4,19 +4,13 @@ Public Class pentoMIMO54
     ''' Pentomimo is created only here, so no handler below may run before Load.
     ''' </summary>
     Private Sub pentoMIMO54_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim g2 As Graphics
-        Dim g3 As Graphics
-        g2 = Canvas.CreateGraphics
-        g3 = Me.inLibrary.CreateGraphics
-
-
         Me.Text = My.Resources.pentoMIMO_title_for_all
 
         Me.pentoMIMO_symbol.Image = My.Resources.pentoMIMO54_symbol
 
         ' Passes the 500 by 500 canvas size; the mouse handlers send positions in the same canvas
         ' pixels.
-        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, g2, g3, My.Resources.pentoMIMO54_title, My.Resources.pentoMIMO54_col, My.Resources.pentoMIMO54_row, My.Resources.pentoMIMO54_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO54_backimage, My.Resources.pentoMIMO54_notused)
+        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO54_title, My.Resources.pentoMIMO54_col, My.Resources.pentoMIMO54_row, My.Resources.pentoMIMO54_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO54_backimage, My.Resources.pentoMIMO54_notused)
         Me.Refresh()
         ' This needs the engine built above; pentomimo and Pentomimo are one field because Visual
         ' Basic ignores case.
