@@ -10,14 +10,13 @@ Public Class pentoMIMO52
 
         ' The canvas size is passed to the engine; the mouse positions sent below are in the same
         ' canvas pixels.
-        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO52_title, My.Resources.pentoMIMO52_col, My.Resources.pentoMIMO52_row, My.Resources.pentoMIMO52_map, My.Resources.pentoMIMO11_icon, My.Resources.pentoMIMO52_backimage, My.Resources.pentoMIMO52_notused)
+        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO52_title, My.Resources.pentoMIMO52_col, My.Resources.pentoMIMO52_row, My.Resources.pentoMIMO52_map, My.Resources.pentoMIMO11_icon, My.Resources.pentoMIMO52_backimage, My.Resources.pentoMIMO52_notused)
         Me.Refresh()
-        ' pentomimo and Pentomimo are one field, as Visual Basic ignores case; this line must
-        ' follow the constructor.
-        Me.pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
-        Call pentomimo.acceptCommandEvents("NEW")
-        Me.Canvas.Image = pentomimo.canvasPicture
-        Me.inLibrary.Image = pentomimo.stripPicture
+        ' This line must follow the constructor.
+        Me.Pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
+        Call Pentomimo.acceptCommandEvents("NEW")
+        Me.Canvas.Image = Pentomimo.canvasPicture
+        Me.inLibrary.Image = Pentomimo.stripPicture
     End Sub
 
     Private Sub pentoMIMO52_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

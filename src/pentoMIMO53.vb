@@ -10,14 +10,13 @@ Public Class pentoMIMO53
 
         ' The 500 by 400 canvas size goes to the engine; mouse positions sent below are in those
         ' canvas pixels.
-        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO53_title, My.Resources.pentoMIMO53_col, My.Resources.pentoMIMO53_row, My.Resources.pentoMIMO53_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO53_backimage, My.Resources.pentoMIMO53_notused)
+        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO53_title, My.Resources.pentoMIMO53_col, My.Resources.pentoMIMO53_row, My.Resources.pentoMIMO53_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO53_backimage, My.Resources.pentoMIMO53_notused)
         Me.Refresh()
-        ' This runs after the constructor, since pentomimo names the same field as Pentomimo in
-        ' case-blind Visual Basic.
-        Me.pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
-        Call pentomimo.acceptCommandEvents("NEW")
-        Me.Canvas.Image = pentomimo.canvasPicture
-        Me.inLibrary.Image = pentomimo.stripPicture
+        ' This runs after the constructor.
+        Me.Pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
+        Call Pentomimo.acceptCommandEvents("NEW")
+        Me.Canvas.Image = Pentomimo.canvasPicture
+        Me.inLibrary.Image = Pentomimo.stripPicture
     End Sub
 
     ''' <summary>

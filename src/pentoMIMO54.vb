@@ -10,15 +10,14 @@ Public Class pentoMIMO54
 
         ' Passes the 500 by 500 canvas size; the mouse handlers send positions in the same canvas
         ' pixels.
-        pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO54_title, My.Resources.pentoMIMO54_col, My.Resources.pentoMIMO54_row, My.Resources.pentoMIMO54_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO54_backimage, My.Resources.pentoMIMO54_notused)
+        Pentomimo = New pentointerface(Canvas.Width, Canvas.Height, Canvas.CreateGraphics, Me.inLibrary.CreateGraphics, My.Resources.pentoMIMO54_title, My.Resources.pentoMIMO54_col, My.Resources.pentoMIMO54_row, My.Resources.pentoMIMO54_map, My.Resources.pentoMIMO11_icon, My.Resources.PentoMIMO54_backimage, My.Resources.pentoMIMO54_notused)
         Me.Refresh()
-        ' This needs the engine built above; pentomimo and Pentomimo are one field because Visual
-        ' Basic ignores case.
-        Me.pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
+        ' This needs the engine built above.
+        Me.Pentomimo.setValues(Canvas.CreateGraphics(), Canvas.Width, Canvas.Height, False)
         ' NEW is sent last, once the engine has its drawing values.
-        Call pentomimo.acceptCommandEvents("NEW")
-        Me.Canvas.Image = pentomimo.canvasPicture
-        Me.inLibrary.Image = pentomimo.stripPicture
+        Call Pentomimo.acceptCommandEvents("NEW")
+        Me.Canvas.Image = Pentomimo.canvasPicture
+        Me.inLibrary.Image = Pentomimo.stripPicture
     End Sub
 
     Private Sub pentoMIMO54_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
