@@ -29,12 +29,7 @@ Public Class BoardWindowTests
     Private Shared Function Shows(control As Control, colour As Color) As Boolean
         Using repainted As New Bitmap(control.Width, control.Height)
             control.DrawToBitmap(repainted, New Rectangle(Point.Empty, repainted.Size))
-            For y As Integer = 0 To repainted.Height - 1
-                For x As Integer = 0 To repainted.Width - 1
-                    If repainted.GetPixel(x, y).ToArgb() = colour.ToArgb() Then Return True
-                Next
-            Next
+            Return OpenBoard.Shows(repainted, colour)
         End Using
-        Return False
     End Function
 End Class

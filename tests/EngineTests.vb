@@ -86,26 +86,16 @@ Public Class EngineTests
             {2, 0, 0, 2}, {11, 0, 3, 3}, {7, 3, 7, 3}, {3, 1, 4, 2}, {4, 1, 1, 4}, {10, 3, 5, 4}}
         Using board As New OpenBoard(New pentoMIMO11, 10, 6)
             For n As Integer = 0 To 11
-                Assert.DoesNotContain(Color.Black.ToArgb(), BoardPixels(board))
+                Assert.False(OpenBoard.Shows(board.Picture, Color.Black))
                 board.Pick(solution(n, 0))
                 For turn As Integer = 1 To solution(n, 1)
                     board.Engine.acceptCommandEvents("ENTER")
                 Next
                 board.Click(solution(n, 2), solution(n, 3))
             Next
-            Assert.Contains(Color.Black.ToArgb(), BoardPixels(board))
+            Assert.True(OpenBoard.Shows(board.Picture, Color.Black))
         End Using
     End Sub
-
-    Private Shared Function BoardPixels(board As OpenBoard) As List(Of Integer)
-        Dim pixels As New List(Of Integer)
-        For y As Integer = 0 To board.Picture.Height - 1
-            For x As Integer = 0 To board.Picture.Width - 1
-                pixels.Add(board.Picture.GetPixel(x, y).ToArgb())
-            Next
-        Next
-        Return pixels
-    End Function
 
     <Fact>
     Public Sub APlacementOverAnotherPieceOrOffTheBoardIsRefused()

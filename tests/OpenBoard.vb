@@ -45,6 +45,18 @@ Friend Class OpenBoard
         Return String.Join(" ", cells)
     End Function
 
+    ''' <summary>
+    ''' Whether any pixel of the picture has this colour.
+    ''' </summary>
+    Public Shared Function Shows(picture As Bitmap, colour As Color) As Boolean
+        For y As Integer = 0 To picture.Height - 1
+            For x As Integer = 0 To picture.Width - 1
+                If picture.GetPixel(x, y).ToArgb() = colour.ToArgb() Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
     Public Sub Pick(slot As Integer)
         Engine.acceptMouseEventInLIb(slot * 30 + 5, 25)
     End Sub
